@@ -71,8 +71,8 @@ Public Class akbCalendarTests
             Next
             Assert.False(form.mas0.Visible)
             Assert.False(form.mas1.Visible)
-            Dim centre = form.Controls("ma" & picked).Top + form.Controls("ma" & picked).Height \ 2
-            Assert.InRange(centre, form.waku0.Top, form.waku0.Bottom)
+            Dim picture = form.Controls("ma" & picked)
+            Assert.InRange(picture.Top + picture.Height \ 2, form.waku0.Top, form.waku0.Bottom)
         End Using
     End Sub
 
@@ -119,7 +119,6 @@ Public Class akbCalendarTests
     Public Sub TheClockBouncesWithinTheTopQuarter()
         Using form = Shown()
             Dim clock = form.kotoba3
-            Dim start = clock.Location
             Dim reachedRight = False, reachedBottom = False
             ' A turn can wait one tick when both edges are reached together: 6 px is two steps.
             For n = 1 To 1000
