@@ -9,14 +9,14 @@ Public Class akbCalendar
     ''' <summary>
     ''' Scroll step in pixels per Timer1 tick; at 50 ms a tick that is 60 px/s.
     ''' </summary>
-    Dim x As Integer = 3
+    Dim scrollStep As Integer = 3
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim i As Integer
-        ma0.Top += x
-        ma1.Top += x
-        ma2.Top += x
-        ma3.Top += x
-        ma4.Top += x
+        ma0.Top += scrollStep
+        ma1.Top += scrollStep
+        ma2.Top += scrollStep
+        ma3.Top += scrollStep
+        ma4.Top += scrollStep
 
 
         If ma0.Top > waku0.Top + waku0.Height Then
@@ -305,26 +305,25 @@ Public Class akbCalendar
         kotoba3.Text = TimeOfDay
 
     End Sub
-    Dim i As Integer = 3
-    Dim j As Integer = 3
     ''' <summary>
-    ''' Class-level i and j are the clock's step per tick; the local i in the other handlers hides
-    ''' this field.
+    ''' The clock's step per Timer6 tick, across and down.
     ''' </summary>
+    Dim clockStepX As Integer = 3
+    Dim clockStepY As Integer = 3
     Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
-        kotoba3.Left = kotoba3.Left + i
-        kotoba3.Top = kotoba3.Top + j
+        kotoba3.Left = kotoba3.Left + clockStepX
+        kotoba3.Top = kotoba3.Top + clockStepY
 
         ' ElseIf reverses at most one direction per tick, so in a corner the other one reverses on
         ' a later tick. The clock stays within the top quarter of the form.
         If kotoba3.Left >= Me.Width - kotoba3.Width Then
-            i = -i
+            clockStepX = -clockStepX
         ElseIf kotoba3.Left <= 0 Then
-            i = -i
+            clockStepX = -clockStepX
         ElseIf kotoba3.Top >= Me.Height / 4 - kotoba3.Height Then
-            j = -j
+            clockStepY = -clockStepY
         ElseIf kotoba3.Top <= 0 Then
-            j = -j
+            clockStepY = -clockStepY
 
         End If
 
