@@ -104,10 +104,8 @@ Public Class akbCalendar
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
 
         Randomize()
-        Dim now As Integer
         ' Rnd is below 1, so this gives 0 to 4, one per picture.
-        now = Int(5 * Rnd())
-        kari.Text = now
+        kari.Text = Int(5 * Rnd())
         ' The pick is made only once per run.
         Timer2.Enabled = False
     End Sub
@@ -132,25 +130,15 @@ Public Class akbCalendar
         If Controls("ma" & Val(kari.Text)).Height > Me.Height / 2 Then
             Timer3.Enabled = False
             Randomize()
-            Dim aitakatta As String
-            Dim everyday As String
-            Dim flying As String
-            Dim heavy As String
-            Dim soundg As String
-            Dim give As String
-            Dim pony As String
-            Dim namida As String
-            Dim heavyrotation As String
             ' Gives 0 to 8, one per Case below.
             rd = Int(9 * Rnd())
             Select Case rd
                 Case Is = 0
 
-                    aitakatta = Application.StartupPath & "\aitakatta2.mp3"
                     ' The quotes keep paths with spaces, such as "sounds good2.mp3", as one
                     ' argument; play then refers to the alias. The return code is not checked, so
                     ' a missing file plays nothing while the colour still changes.
-                    Dim str As String = String.Format("open ""{0}"" alias MySound21", aitakatta)
+                    Dim str As String = String.Format("open ""{0}"" alias MySound21", Application.StartupPath & "\aitakatta2.mp3")
                     Dim res As String = ""
                     mciSendString(str, res, 0, 0)
                     str = "play MySound21"
@@ -159,8 +147,7 @@ Public Class akbCalendar
 
                     Me.BackColor = Color.Lime
                 Case Is = 1
-                    everyday = Application.StartupPath & "\everyday2.mp3"
-                    Dim str As String = String.Format("open ""{0}"" alias MySound22", everyday)
+                    Dim str As String = String.Format("open ""{0}"" alias MySound22", Application.StartupPath & "\everyday2.mp3")
                     Dim res As String = ""
 
                     mciSendString(str, res, 0, 0)
@@ -170,8 +157,7 @@ Public Class akbCalendar
 
                     Me.BackColor = Color.LightPink
                 Case Is = 2
-                    flying = Application.StartupPath & "\flying2.mp3"
-                    Dim str As String = String.Format("open ""{0}"" alias MySound23", flying)
+                    Dim str As String = String.Format("open ""{0}"" alias MySound23", Application.StartupPath & "\flying2.mp3")
                     Dim res As String = ""
                     mciSendString(str, res, 0, 0)
                     str = "play MySound23"
@@ -179,8 +165,7 @@ Public Class akbCalendar
                     mciSendString(str, res, 0, 0)
                     Me.BackColor = Color.LightCoral
                 Case Is = 3
-                    heavy = Application.StartupPath & "\heavy3.mp3"
-                    Dim str As String = String.Format("open ""{0}"" alias MySound24", heavy)
+                    Dim str As String = String.Format("open ""{0}"" alias MySound24", Application.StartupPath & "\heavy3.mp3")
                     Dim res As String = ""
                     mciSendString(str, res, 0, 0)
                     str = "play MySound24"
@@ -188,8 +173,7 @@ Public Class akbCalendar
                     mciSendString(str, res, 0, 0)
                     Me.BackColor = Color.LightBlue
                 Case Is = 4
-                    soundg = Application.StartupPath & "\sounds good2.mp3"
-                    Dim str As String = String.Format("open ""{0}"" alias MySound25", soundg)
+                    Dim str As String = String.Format("open ""{0}"" alias MySound25", Application.StartupPath & "\sounds good2.mp3")
                     Dim res As String = ""
                     mciSendString(str, res, 0, 0)
                     str = "play MySound25"
@@ -197,8 +181,7 @@ Public Class akbCalendar
                     mciSendString(str, res, 0, 0)
                     Me.BackColor = Color.WhiteSmoke
                 Case Is = 5
-                    give = Application.StartupPath & "\give.mp3"
-                    Dim str As String = String.Format("open ""{0}"" alias MySound26", give)
+                    Dim str As String = String.Format("open ""{0}"" alias MySound26", Application.StartupPath & "\give.mp3")
                     Dim res As String = ""
                     mciSendString(str, res, 0, 0)
                     str = "play MySound26"
@@ -206,8 +189,7 @@ Public Class akbCalendar
                     mciSendString(str, res, 0, 0)
                     Me.BackColor = Color.DarkBlue
                 Case Is = 6
-                    pony = Application.StartupPath & "\pony.mp3"
-                    Dim str As String = String.Format("open ""{0}"" alias MySound27", pony)
+                    Dim str As String = String.Format("open ""{0}"" alias MySound27", Application.StartupPath & "\pony.mp3")
                     Dim res As String = ""
                     mciSendString(str, res, 0, 0)
                     str = "play MySound27"
@@ -215,8 +197,7 @@ Public Class akbCalendar
                     mciSendString(str, res, 0, 0)
                     Me.BackColor = Color.MistyRose
                 Case Is = 7
-                    namida = Application.StartupPath & "\namida.mp3"
-                    Dim str As String = String.Format("open ""{0}"" alias MySound28", namida)
+                    Dim str As String = String.Format("open ""{0}"" alias MySound28", Application.StartupPath & "\namida.mp3")
                     Dim res As String = ""
                     mciSendString(str, res, 0, 0)
                     str = "play MySound28"
@@ -224,8 +205,7 @@ Public Class akbCalendar
                     mciSendString(str, res, 0, 0)
                     Me.BackColor = Color.DarkSeaGreen
                 Case Is = 8
-                    heavyrotation = Application.StartupPath & "\Heavyrotation.mp3"
-                    Dim str As String = String.Format("open ""{0}"" alias MySound29", heavyrotation)
+                    Dim str As String = String.Format("open ""{0}"" alias MySound29", Application.StartupPath & "\Heavyrotation.mp3")
                     Dim res As String = ""
                     mciSendString(str, res, 0, 0)
                     str = "play MySound29"
